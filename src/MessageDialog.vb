@@ -1,0 +1,3 @@
+Public Class MessageDialog
+
+End Class
