@@ -31,7 +31,7 @@ Public Class StudentPortal
                     MessageDialog.Label1.Text = "Course Prerequisite CIS-615-I03 not completed.  Course not added to current enrollment."
                     MessageDialog.Show()
                 Case "CIS-636-I03"
-                    MessageDialog.Label1.text = "Course Prerequisite CIS-615-I03 not completed.  Course not added to current enrollment."
+                    MessageDialog.Label1.Text = "Course Prerequisite CIS-615-I03 not completed.  Course not added to current enrollment."
                     MessageDialog.Show()
                 Case "EC-692-I03"
                     listEnrolledCourses.Items.Add(listAvailableCourses.SelectedItem)
