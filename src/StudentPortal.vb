@@ -1,5 +1,5 @@
 Public Class StudentPortal
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub StudentPortal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
