@@ -30,7 +30,7 @@ Partial Class StudentPortal
         Me.listEnrolledCourses = New System.Windows.Forms.ListBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lstCompletedCourses = New System.Windows.Forms.ListBox()
-        Me.listCompletedCourses = New System.Windows.Forms.Label()
+        Me.lblCompletedCourses = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -44,7 +44,7 @@ Partial Class StudentPortal
         Me.GroupBox1.Controls.Add(Me.listEnrolledCourses)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Controls.Add(Me.lstCompletedCourses)
-        Me.GroupBox1.Controls.Add(Me.listCompletedCourses)
+        Me.GroupBox1.Controls.Add(Me.lblCompletedCourses)
         Me.GroupBox1.Location = New System.Drawing.Point(59, 22)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(536, 301)
@@ -116,14 +116,14 @@ Partial Class StudentPortal
         Me.lstCompletedCourses.Size = New System.Drawing.Size(123, 160)
         Me.lstCompletedCourses.TabIndex = 2
         '
-        'listCompletedCourses
+        'lblCompletedCourses
         '
-        Me.listCompletedCourses.AutoSize = True
-        Me.listCompletedCourses.Location = New System.Drawing.Point(27, 27)
-        Me.listCompletedCourses.Name = "listCompletedCourses"
-        Me.listCompletedCourses.Size = New System.Drawing.Size(98, 13)
-        Me.listCompletedCourses.TabIndex = 1
-        Me.listCompletedCourses.Text = "Completed Courses"
+        Me.lblCompletedCourses.AutoSize = True
+        Me.lblCompletedCourses.Location = New System.Drawing.Point(27, 27)
+        Me.lblCompletedCourses.Name = "lblCompletedCourses"
+        Me.lblCompletedCourses.Size = New System.Drawing.Size(98, 13)
+        Me.lblCompletedCourses.TabIndex = 1
+        Me.lblCompletedCourses.Text = "Completed Courses"
         '
         'Button1
         '
@@ -150,7 +150,7 @@ Partial Class StudentPortal
 
     End Sub
     Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents listCompletedCourses As Label
+    Friend WithEvents lblCompletedCourses As Label
     Friend WithEvents lstCompletedCourses As ListBox
     Friend WithEvents listEnrolledCourses As ListBox
     Friend WithEvents Label1 As Label
